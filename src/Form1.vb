@@ -4,8 +4,13 @@ Public Class Form1
         Dim CuspHeight As Single = 0.1
         Dim ToolRadius As Single
         Dim StepOver As Single
-        ToolRadius = TxtToolRadius.Text
-        StepOver = TxtStepOver.Text
+        Try
+            ToolRadius = TxtToolRadius.Text
+            StepOver = TxtStepOver.Text
+        Catch ex As Exception
+            MsgBox("请输入数字")
+            Exit Sub
+        End Try
 
         If StepOver >= ToolRadius * 2 Then
             MsgBox("行距必须小于刀具直径")
@@ -20,11 +25,16 @@ Public Class Form1
         Dim StepOver As Single
         Dim CuspHeight As Single = 0.5
         Dim ToolRadius As Single
-        ToolRadius = TxtToolRadius.Text
-        CuspHeight = TxtCuspHeight.Text
+        Try
+            ToolRadius = TxtToolRadius.Text
+            CuspHeight = TxtCuspHeight.Text
+        Catch ex As Exception
+            MsgBox("请输入数字")
+            Exit Sub
+        End Try
 
-        If CuspHeight >= ToolRadius * 2 Then
-            MsgBox("残高必须小于刀具直径")
+        If CuspHeight >= ToolRadius Then
+            MsgBox("残高必须小于刀具半径")
             Exit Sub
         End If
         ' Inverse of the step-to-cusp formula: R=5, cusp 1 gives sqrt(40 - 4) = 6.

@@ -44,6 +44,9 @@ Public Class Form1Tests
             CType(form.Controls("StepToCusp"), Button).PerformClick()
             Assert.Equal("1", Box(form, "TxtCuspHeight").Text)
             Assert.Equal("3", Box(form, "TxtCuspHeightActual").Text)
+            Box(form, "TxtStepOver").Text = ""
+            Assert.True(ClickClosingMessageBox(form, "StepToCusp"))
+            Assert.Equal("1", Box(form, "TxtCuspHeight").Text)
         End Using
     End Sub
 
@@ -51,6 +54,9 @@ Public Class Form1Tests
     Public Sub CuspToStepGivesStepOver()
         Using form = NewForm("5", "", "1")
             CType(form.Controls("CuspToStep"), Button).PerformClick()
+            Assert.Equal("6", Box(form, "TxtStepOver").Text)
+            Box(form, "TxtCuspHeight").Text = "abc"
+            Assert.True(ClickClosingMessageBox(form, "CuspToStep"))
             Assert.Equal("6", Box(form, "TxtStepOver").Text)
         End Using
     End Sub
