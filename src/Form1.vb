@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StepToCusp.Click
+    Private Sub StepToCusp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StepToCusp.Click
         Dim CuspHeight As Single = 0.1
         Dim ToolRadius As Single
         Dim StepOver As Single
