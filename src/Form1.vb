@@ -1,7 +1,6 @@
 Public Class Form1
 
     Private Sub StepToCusp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StepToCusp.Click
-        Dim CuspHeight As Single = 0.1
         Dim ToolRadius As Single
         Dim StepOver As Single
         Try
@@ -22,8 +21,7 @@ Public Class Form1
 
 
     Private Sub CuspToStep_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CuspToStep.Click
-        Dim StepOver As Single
-        Dim CuspHeight As Single = 0.5
+        Dim CuspHeight As Single
         Dim ToolRadius As Single
         Try
             ToolRadius = TxtToolRadius.Text
