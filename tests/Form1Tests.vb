@@ -79,7 +79,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CuspOfAtLeastTheDiameterIsRefused()
+    Public Sub CuspOfAtLeastTheRadiusIsRefused()
         Using form = NewForm("5", "7", "10")
             Assert.True(ClickClosingMessageBox(form, "CuspToStep"))
             Assert.Equal("7", Box(form, "TxtStepOver").Text)
